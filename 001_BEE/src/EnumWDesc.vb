@@ -1,0 +1,29 @@
+Public Class EnumWDesc
+    Inherits Attribute
+    Public Description As String
+
+    Public Sub New(ByVal Desc As String)
+
+        Description = Desc
+
+    End Sub
+    ''' <summary>
+    ''' Values without the attribute map to an empty string; duplicate values make Add throw.
+    ''' </summary>
+    Public Shared Function GetDescs(ByRef Enumeration As Type) As Dictionary(Of Object, Object)
+        Dim R As New Dictionary(Of Object, Object)
+        Dim Enums As Array = System.Enum.GetValues(Enumeration)
+        Dim Fields() As System.Reflection.FieldInfo = Enumeration.GetFields
+        For X As Integer = 0 To Enums.Length - 1
+            ' X + 1 skips the value__ field and assumes fields follow GetValues order.
+            Dim Descs() As EnumWDesc = CType(Fields(X + 1).GetCustomAttributes(GetType(EnumWDesc), False), EnumWDesc())
+            If Descs.Length = 0 Then
+                R.Add(Enums(X), "")
+            Else
+                R.Add(Enums(X), Descs(0).Description)
+            End If
+        Next
+        Return R
+    End Function
+
+End Class

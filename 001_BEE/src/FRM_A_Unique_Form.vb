@@ -58,7 +58,7 @@ Public Class FRM_A_Unique_form
         End Sub
 
 
-        Public ReadOnly Property bmpUC_Type() As ebmpUC_Type
+        Public ReadOnly Property bmpUC_Type() As ebmpUC_Type Implements IF_UserControl.bmpUC_Type
             Get
                 Return ebmpUC_Type.Setup
             End Get
@@ -245,7 +245,7 @@ Public Class FRM_A_Unique_form
                 ' - Note OFF
                 Dim tmpNote As Note = CType(Data, Note)
                 ' Only the released pitch is stopped; other held notes keep sounding.
-                MIDIMaster.StopNote(tmpNote.Pitch)
+                MIDIMaster.StopNote(tmpNote.MIDI)
 
             Case IF_UserControl_UserInput.eInputType.Digest
                 ' - Digest

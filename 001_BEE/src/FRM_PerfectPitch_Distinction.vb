@@ -194,7 +194,7 @@ Public Class FRM_PerfectPitch_Distinction
     End Sub
 
     Private Sub CMD_X_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_X.Click
-        FRM_Main_Release.Show()
+        FRM_Main.Show()
         Me.Close()
     End Sub
 

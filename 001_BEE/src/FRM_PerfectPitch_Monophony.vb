@@ -204,10 +204,10 @@ Public Class FRM_PerfectPitch_Monophony
                     tempstr = cf.Count.ToString & Messages("[FR] fois vous avez entendu un [EN] times you've heard a ")
                 End If
                 ' Equal names mean the same note name was given in another octave.
-                If cf.Truth = cf.Answer Then
+                If cf.Truth = cf.ConfusedWith Then
                     tempstr &= cf.Truth & Messages("[FR] et confondu l'octave[EN] and got the wrong octave")
                 Else
-                    tempstr &= cf.Truth & Messages("[FR] et répondu [EN] and answered ") & cf.Answer
+                    tempstr &= cf.Truth & Messages("[FR] et répondu [EN] and answered ") & cf.ConfusedWith
                 End If
 
                 LST_Confusions.Items.Add(tempstr)
@@ -231,7 +231,7 @@ Public Class FRM_PerfectPitch_Monophony
 #Region "Bottom Buttonz"
     Private Sub CMD_X_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_X.Click
         UC_old_NotesToUse.Shutdown()
-        FRM_Main_Release.Show()
+        FRM_Main.Show()
         Me.Close()
     End Sub
     Private Sub CMD_Reponse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_Reponse.Click

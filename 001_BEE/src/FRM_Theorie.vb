@@ -12,7 +12,7 @@ Public Class FRM_Theorie
             p = Progress.GeneratePattern()
 
             CtL_Octave.ResetColors()
-            CtL_Octave.Color(p.Tonique.Note) = Color.Red
+            CtL_Octave.Color(p.Tonique.NoteID) = Color.Red
 
             LBL_Tonique.Text = p.Tonique.ToString()
             LBL_Intervalle.Text = p.Interval.ToString()

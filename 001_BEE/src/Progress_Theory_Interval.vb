@@ -40,7 +40,7 @@ Public Class Progress_Theory_Interval
         If Pattern.Count = 1 Then
             ' The expected note is tonic plus offset, for example 60 + 7 = 67. Only NoteID is
             ' compared, so the octave is ignored.
-            Response = New Note(Att.Tonique.MIDI + Att.Interval.MidiOffset)
+            Response = New Note(Att.Tonique.MIDI + Att.Interval.IntervalInSemiTons)
             If Pattern(0).NoteID = Response.NoteID Then
                 CurGuessQuality = ebmpGuessQuality.Good
             End If

@@ -17,6 +17,13 @@ Public Class Stats_Master
         Public TimeSpan As TimeSpan
     End Structure
 
+    ''' <summary>
+    ''' The bits of bmpGuessQuality that every exercise shares.
+    ''' </summary>
+    Public Enum ebmpGuessQuality
+        Guess_Result = 1
+    End Enum
+
     Public Shared Sub Add(ByVal Question As Pattern, ByVal Response As Pattern, ByVal bmpGuessQuality As Byte, ByVal AnswerTime As TimeSpan, Optional ByVal TimeStamp As Date = Nothing)
         ' An omitted Date is Date.MinValue, so a missing or explicit MinValue stamp becomes the
         ' current time.

@@ -3,7 +3,7 @@ Public Class UC_AnswerTimePanel
     Implements IF_UserControl_UserFeedback
 
 #Region "IF_UserControl"
-    Public ReadOnly Property bmpUC_Type() As eBMPUC_Type
+    Public ReadOnly Property bmpUC_Type() As eBMPUC_Type Implements IF_UserControl.bmpUC_Type
         Get
             Return eBMPUC_Type.UserFeedback
         End Get

@@ -38,7 +38,7 @@ Public Class UC_Bravo
 
 #Region "Interface Implements"
 
-    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type
+    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type Implements IF_UserControl.bmpUC_Type
         Get
             Return ebmpUC_Type.UserFeedback
         End Get

@@ -129,7 +129,7 @@ Public Class UC_GO_Button
 
 #Region "Interface Implements"
 
-    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type
+    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type Implements IF_UserControl.bmpUC_Type
         Get
             Return ebmpUC_Type.Setup
         End Get

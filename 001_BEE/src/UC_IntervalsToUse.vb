@@ -32,7 +32,7 @@ Public Class UC_IntervalsToUse
 #End Region
 
 #Region "UserControl"
-    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type
+    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type Implements IF_UserControl.bmpUC_Type
         Get
             Return ebmpUC_Type.Setup
         End Get

@@ -197,7 +197,7 @@ Public Class UC_NotesToUse
         With New Note
             For degre = 0 To 11
                 chk = CHKs(degre)
-                .Degree = degre
+                .NoteID = degre
                 If chk.Checked Then
                     My.Settings.NotesActives.Add(.ToString)
                 End If
@@ -208,7 +208,7 @@ Public Class UC_NotesToUse
 
 #Region "IF_CurrentExercice"
 
-    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type
+    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type Implements IF_UserControl.bmpUC_Type
         Get
             Return ebmpUC_Type.Setup
         End Get

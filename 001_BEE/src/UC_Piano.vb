@@ -88,7 +88,7 @@ Public Partial Class UC_Piano
         CtL_Piano.Color(Pattern.Tonique.MIDI) = cTonique
         ' The second key is the tonic's MIDI number plus Interval.af; CByte throws
         ' OverflowException if that sum falls outside 0 to 255.
-        CtL_Piano.Color(CByte(Pattern.Tonique.MIDI + Pattern.Interval.af)) = cNote
+        CtL_Piano.Color(CByte(Pattern.Tonique.MIDI + Pattern.Interval.IntervalInSemiTons)) = cNote
     End Sub
 
     Public Sub Colorize(ByRef Pattern As PatternChord)
@@ -107,7 +107,7 @@ Public Partial Class UC_Piano
     End Sub
 
 #Region "IF_UserControl"
-    ReadOnly Property bmpUC_Type() As ebmpUC_Type
+    ReadOnly Property bmpUC_Type() As ebmpUC_Type Implements IF_UserControl.bmpUC_Type
         Get
             Return ebmpUC_Type.UserInput
         End Get

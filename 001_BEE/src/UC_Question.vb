@@ -14,7 +14,7 @@ Public Class UC_Question
     End Sub
 
 #Region "IF_UserControl"
-    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type
+    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type Implements IF_UserControl.bmpUC_Type
         Get
             Return ebmpUC_Type.UserFeedback
         End Get

@@ -4,7 +4,7 @@ Imports BEE.Stats_Master
 Public Class UC_ScoreByNotePanel
     Implements IF_UserControl, IF_UserControl_UserFeedback
 
-    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type
+    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type Implements IF_UserControl.bmpUC_Type
         Get
             Return ebmpUC_Type.UserFeedback
         End Get
@@ -24,7 +24,7 @@ Public Class UC_ScoreByNotePanel
         Dim iGoodAnswers As Integer
         ' A stat counts as good when its quality has the Guess_Result bit set.
         Dim Qry As Object = From zStat In Stats _
-                  Group By Note = zStat.Patt2Guess(0).ag Into ByNoteStats = Group, _
+                  Group By Note = zStat.Patt2Guess(0).NoteID Into ByNoteStats = Group, _
                       Count(), _
                       GoodAnswers = Count(zStat.bmpGuessQuality And ebmpGuessQuality.Guess_Result)
         ' Sorting by Tag makes the array index equal the note number 0 to 11, which row.Note

@@ -189,7 +189,7 @@ Public Class UC_Tuner
         Me.Value = CSng((Val(sender.text) / 100))
     End Sub
 
-    Public ReadOnly Property bmpUC_Type() As eBmpUC_Type
+    Public ReadOnly Property bmpUC_Type() As eBmpUC_Type Implements IF_UserControl.bmpUC_Type
         Get
             Return eBmpUC_Type.UserInput
         End Get

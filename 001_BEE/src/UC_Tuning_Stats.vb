@@ -13,9 +13,9 @@ Public Class UC_Tuning_Stats
         VUs = (From Z As CTL_VuMeter In Me.Controls.OfType(Of CTL_VuMeter)() Where IsNumeric(Z.Tag) Order By CByte(Z.Tag)).ToList
     End Sub
 
-    Public ReadOnly Property bmpUC_Type() As Stats.ebmpUC_Type Implements IF_UserControl.bmpUC_Type
+    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type Implements IF_UserControl.bmpUC_Type
         Get
-            Return Stats.ebmpUC_Type.UserFeedback
+            Return ebmpUC_Type.UserFeedback
         End Get
     End Property
 
@@ -45,7 +45,7 @@ Public Class UC_Tuning_Stats
                 tTune = S.PattGuessed
                 ' Maps the offset onto the meter's 0..2000 scale: Tuning 0 gives 1000 (centre),
                 ' -0.25 gives 750.
-                VUs(CInt(tTune.Tonique)).NewNeedle(CInt(tTune.Tuning * 1000 + 1000), Color.Tomato)
+                VUs(tTune.Tonique.NoteID).NewNeedle(CInt(tTune.Tuning * 1000 + 1000), Color.Tomato)
             End If
         Next
 
@@ -53,7 +53,7 @@ Public Class UC_Tuning_Stats
         If Stats_Master.LastStat.PattGuessed Is Nothing Then Exit Sub
         If GetType(PatternTuning).IsAssignableFrom(Stats_Master.LastStat.PattGuessed.GetType) Then
             tTune = Stats_Master.LastStat.PattGuessed
-            VUs(CInt(tTune.Tonique)).NewNeedle(CInt(tTune.Tuning * 1000 + 1000), Color.White)
+            VUs(tTune.Tonique.NoteID).NewNeedle(CInt(tTune.Tuning * 1000 + 1000), Color.White)
         End If
     End Sub
 

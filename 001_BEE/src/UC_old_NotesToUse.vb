@@ -165,7 +165,7 @@ Public Class UC_old_NotesToUse
         ' This assumes exactly twelve note boxes in CHKs.
         For i As Integer = 0 To 11
             ch = CHKs(i)
-            n.Index = CByte(i)
+            n.NoteID = CByte(i)
             If ch.Checked = True Then My.Settings.NotesActives.Add(n.ToString)
         Next
         My.Settings.Save()
@@ -186,7 +186,7 @@ Public Class UC_old_NotesToUse
 
 #Region "_Implements IF_UserControl"
 
-    ReadOnly Property bmpUC_Type() As ebmpUC_Type
+    ReadOnly Property bmpUC_Type() As ebmpUC_Type Implements IF_UserControl.bmpUC_Type
         Get
             Return ebmpUC_Type.Setup
         End Get

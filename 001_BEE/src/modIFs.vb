@@ -1,5 +1,5 @@
 Public Interface IF_UserControl
-    ReadOnly Property bmpUC_Type() As Stats.ebmpUC_Type
+    ReadOnly Property bmpUC_Type() As ebmpUC_Type
     Sub SetDynamicObjects(ByRef Progress As Progress_BASE)
     Sub Shutdown()
 End Interface

@@ -92,6 +92,22 @@ Public Class CTL_Piano
         End Set
     End Property
 
+    ''' <summary>
+    ''' Enables or disables the key of a MIDI note; Enable also resets its colour.
+    ''' </summary>
+    Property Enable(ByVal MIDInote As Byte) As Boolean
+        Get
+            CheckValidMIDI(MIDInote)
+            Dim tmpNote As tNote = Note2tNote(MIDInote)
+            Return CTLArr(Calc_OctaveID(tmpNote)).Enable(tmpNote.Note)
+        End Get
+        Set(ByVal Value As Boolean)
+            CheckValidMIDI(MIDInote)
+            Dim tmpNote As tNote = Note2tNote(MIDInote)
+            CTLArr(Calc_OctaveID(tmpNote)).Enable(tmpNote.Note) = Value
+        End Set
+    End Property
+
     Sub ResetColors()
         Dim i As Integer
         For i = 0 To CTLArr.Length - 1

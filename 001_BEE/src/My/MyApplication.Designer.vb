@@ -13,7 +13,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = My.Forms.FRM_Main_Release
+            Me.MainForm = My.Forms.FRM_Main
         End Sub
     End Class
 End Namespace

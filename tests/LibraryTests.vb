@@ -1,19 +1,7 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The four libraries, called as BEE calls them.
 ''' </summary>
 Public Class LibraryTests
-
-    Private Shared Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
-        GetType(Control).GetMethod(Method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, New Object() {Args})
-    End Sub
-
-    Private Shared Sub Click(ByVal Key As Control)
-        Dim Args As New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)
-        Raise(Key, "OnMouseDown", Args)
-        Raise(Key, "OnMouseUp", Args)
-    End Sub
 
     <Fact>
     Public Sub PianoKeysRaiseTheirMidiNumbersAndTakeTheirColours()

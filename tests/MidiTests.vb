@@ -1,21 +1,7 @@
-Imports System.IO
-
 ''' <summary>
 ''' What CLS_MIDI_Master sends, read from the MIDI stand-in's standard output.
 ''' </summary>
 Public Class MidiTests
-
-    Public Shared Function Capture(ByVal Action As Action) As String
-        Dim Previous As TextWriter = Console.Out
-        Dim Writer As New StringWriter
-        Console.SetOut(Writer)
-        Try
-            Action()
-        Finally
-            Console.SetOut(Previous)
-        End Try
-        Return Writer.ToString
-    End Function
 
     <Fact>
     Public Sub BendItSendsTheWheelAroundItsCentre()

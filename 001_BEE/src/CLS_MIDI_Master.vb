@@ -8,8 +8,7 @@ Public Class CLS_MIDI_Master
     Private _RNDInstLst As New Specialized.StringCollection
     Private WithEvents TMR_AutoNotesOFF As System.Timers.Timer
     ''' <summary>
-    ''' Read when InitMIDI builds the timer and again on each play. Zero or less turns auto note-off
-    ''' off.
+    ''' Read on each play. Zero or less turns auto note-off off.
     ''' </summary>
     Public AutoNotesOFFDelayms As Integer = 2000
 
@@ -43,7 +42,7 @@ Public Class CLS_MIDI_Master
         Next
 
         ' InitMIDI must run before any play call, because StartAutoOFFTimer uses this timer.
-        TMR_AutoNotesOFF = New System.Timers.Timer(AutoNotesOFFDelayms)
+        TMR_AutoNotesOFF = New System.Timers.Timer()
 
         ' ----- Init MIDI In
         Lst = GetMIDIInDevices()
@@ -75,6 +74,9 @@ Public Class CLS_MIDI_Master
             _MIDI_OutInst.ChangePatchGM(MIDIWrapper.GMInstruments.AcousticGrandPiano)
         End Try
 
+
+        ' The random instrument is drawn from the configured list, as it stands now.
+        SetRandomizableInstruments(My.Settings.MIDI_Inst_List)
 
         My.Settings.Save()
 

@@ -31,7 +31,22 @@ Public Class FRM_Theorie
         ' Ajoutez une initialisation quelconque après l'appel InitializeComponent().
         MIDIMaster.AutoNotesOFFDelayms = 2000
 
+        ' Only the intervals whose box is checked are asked, from the start.
+        For Each Interval As Interval In CType(Progress, Progress_BASE.IF_HasIntervalGenerator).IntervalGenerator
+            Interval.Active = False
+        Next
+        For Each CHK As CheckBox In PNL_IntervalsActivator.Controls
+            CHK_Interval_CheckedChanged(CHK, Nothing)
+        Next
 
+
+    End Sub
+
+    ''' <summary>
+    ''' Each interval box carries its interval's size (an eIntervals value) in Tag.
+    ''' </summary>
+    Private Sub CHK_Interval_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_Seconde.CheckedChanged, CHK_Tiercemineure.CheckedChanged, CHK_Tiercemajeure.CheckedChanged, CHK_Quarte.CheckedChanged, CHK_Quinte.CheckedChanged, CHK_Sixte.CheckedChanged, CHK_Septieme.CheckedChanged
+        CType(Progress, Progress_BASE.IF_HasIntervalGenerator).IntervalGenerator(sender.Tag).Active = sender.Checked
     End Sub
 
     Private Sub CMD_X_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_X.Click

@@ -95,7 +95,7 @@ Public Class UC_NotesToUse
 
         Dim P As Progress_PerfectPitch_Monophony
 
-        P = P
+        P = Progress
         P.FautesOctave = CHK_Octave.Checked
 
     End Sub
@@ -215,6 +215,7 @@ Public Class UC_NotesToUse
     End Property
 
     Public Sub SetDynamicObjects(ByRef Progress As Progress_BASE) Implements IF_UserControl.SetDynamicObjects
+        Me.Progress = Progress
     End Sub
 
 #End Region

@@ -16,12 +16,7 @@ Friend Module Helpers
     ''' BEE's settings at their defaults, then MIDI set up as FRM_Main does when it loads.
     ''' </summary>
     Public Sub StartBee()
-        ' Under Mono, saving a setting that still holds its default writes it empty: each is set
-        ' once, as BEE.exe.config does for the program.
         Settings.Reset()
-        For Each P As Configuration.SettingsProperty In Settings.Properties
-            Settings(P.Name) = Settings(P.Name)
-        Next
         MIDIMaster.InitMIDI()
     End Sub
 

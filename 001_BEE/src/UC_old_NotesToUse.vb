@@ -22,6 +22,9 @@ Public Class UC_old_NotesToUse
         CMB_Polyphony.SelectedIndex = 0
         CMB_Octaves.SelectedIndex = 0
 
+        ' Set before the saved notes are loaded, since its handler checks every note.
+        CHK_RandomNote.Checked = True
+
         NotesActivesLoad()
 
         ' On attache chk au changement de status: à la fois pour redéfinir les notes a jouer dans pattern generator et dans l 'instance du formulaire 
@@ -32,8 +35,6 @@ Public Class UC_old_NotesToUse
             ' box then pushes each box's current state into the pattern generator.
             CHK_NOTES_CheckedChanged(c, Nothing)
         Next
-
-        CHK_RandomNote.Checked = True
 
         CMB_Octaves.SelectedIndex = 0
         CMB_Polyphony.SelectedIndex = 0
@@ -150,6 +151,12 @@ Public Class UC_old_NotesToUse
         Dim ch As CheckBox
         Dim n As New Note
         If My.Settings.NotesActives Is Nothing = False Then
+            ' Only the saved notes stay checked; with none saved, all do.
+            If My.Settings.NotesActives.Count > 0 Then
+                For Each ch In CHKs
+                    ch.Checked = False
+                Next
+            End If
             For i As Integer = 0 To My.Settings.NotesActives.Count - 1
                 ' The stored name must map to a degree from 0 to 11, or indexing CHKs fails.
                 ch = CHKs(n.GetDegreeFromName(My.Settings.NotesActives(i)))

@@ -52,6 +52,27 @@ Friend Module Helpers
     End Sub
 
     ''' <summary>
+    ''' Runs Action, answers the message box it shows and returns the box's text.
+    ''' </summary>
+    Public Function AnswerMessage(ByVal Action As Action, Optional ByVal Answer As DialogResult = DialogResult.OK) As String
+        Dim Text As String = Nothing
+        Dim Watch As New Timer With {.Interval = 50}
+        AddHandler Watch.Tick, Sub()
+                                   For Each Box As Form In Application.OpenForms.Cast(Of Form).Where(Function(F) F.GetType.Name = "MessageBoxForm").ToList
+                                       Text = CStr(Box.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Box))
+                                       Box.DialogResult = Answer
+                                   Next
+                               End Sub
+        Watch.Start()
+        Try
+            Action()
+        Finally
+            Watch.Stop()
+        End Try
+        Return Text
+    End Function
+
+    ''' <summary>
     ''' What the MIDI stand-in prints while Action runs.
     ''' </summary>
     Public Function Capture(ByVal Action As Action) As String

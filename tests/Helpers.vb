@@ -21,7 +21,7 @@ Friend Module Helpers
     End Sub
 
     Public Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
-        GetType(Control).GetMethod(Method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, New Object() {Args})
+        Target.GetType.GetMethod(Method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, New Object() {Args})
     End Sub
 
     ''' <summary>

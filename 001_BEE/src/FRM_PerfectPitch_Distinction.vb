@@ -24,6 +24,8 @@ Public Class FRM_PerfectPitch_Distinction
         UC_GO_Button.Shutdown()
         MIDIMaster.ShutUp()
         Progress.QuitExercise()
+        ' A closed window stops listening to the MIDI keyboard.
+        LocalMIDImaster = Nothing
     End Sub
 
     '''''''''''''''''''''''''''''''''''''''''''''''''''''

@@ -28,6 +28,8 @@ Public Class FRM_PerfectPitch_Monophony
         UC_GO_Button.Shutdown()
         MIDIMaster.ShutUp()
         Progress.QuitExercise()
+        ' A closed window stops listening to the MIDI keyboard.
+        LocalMIDIMaster = Nothing
     End Sub
 #End Region
 

@@ -58,7 +58,7 @@ Public Class PatternGenerator
         For OctaveIdx As Integer = 0 To _Octaves.Length - 1
             For NoteID As Byte = 0 To 11
                 Dim N As New Note(CByte(_MinOctave + OctaveIdx), NoteID)
-                If _Octaves(OctaveIdx) And _Notes(NoteID) And Not Excluded.ContainsMIDInote(N.MIDI) Then Candidates.Add(N)
+                If IsActivatedMIDInote(N.MIDI) And Not Excluded.ContainsMIDInote(N.MIDI) Then Candidates.Add(N)
             Next
         Next
 

@@ -43,7 +43,7 @@ Public Class JobTests
         Dim F As New FRM_PerfectPitch_Monophony
         F.Show()
         Dim Asked As Integer = GO(F.UC_GO_Button).Single
-        PressKey(F.CtL_Piano, Other({Asked, Asked + 12, Asked - 12}))
+        PressKey(F.CtL_Piano, Other(Enumerable.Range(0, 128).Where(Function(M) M Mod 12 = Asked Mod 12)))
         Assert.Equal("OOPS", F.UC_Bravo.LBL_Message.Text)
 
         ' A MIDI key in another octave is right, octave faults being off.

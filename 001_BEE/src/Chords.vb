@@ -59,8 +59,12 @@ Public Class Chord
 
         Next
     End Sub
+    ''' <summary>
+    ''' The chord's span in semitones: its largest offset.
+    ''' </summary>
     Public ReadOnly Property Width() As Byte
         Get
+            Return CByte(Ecarts.Cast(Of Object).Max(Function(Ecart) CInt(Ecart)))
         End Get
     End Property
 End Class

@@ -67,7 +67,7 @@ Public Class FRM_PerfectChords
             Dim Chord As Chord = Progress.GetChords.GenerateChord()
             ' The tonic leaves room on the piano for the chord's highest note.
             Dim Lowest As Integer = (CtL_Piano.BaseOctave + 1) * 12
-            Dim Highest As Integer = Lowest + CtL_Piano.NoteCount - 1 - Chord.Ecarts.Cast(Of Object).Max(Function(Ecart) CInt(Ecart))
+            Dim Highest As Integer = Lowest + CtL_Piano.NoteCount - 1 - Chord.Width
             CurChord = New PatternChord(New Note(CByte(New Random().Next(Lowest, Highest + 1))), Chord)
             Answered = False
             Chrono.Restart()

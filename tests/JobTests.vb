@@ -181,13 +181,19 @@ Public Class JobTests
         F.CHK_Quinte.Checked = False
         F.CHK_Seconde.Checked = True
         Assert.Equal({2, 3, 4}, Asked())
+        ' The last box checked stays checked, with a message.
+        F.CHK_Seconde.Checked = False
+        F.CHK_Tiercemineure.Checked = False
+        Assert.Contains("au moins un intervalle", AnswerMessage(Sub() F.CHK_Tiercemajeure.Checked = False))
+        Assert.True(F.CHK_Tiercemajeure.Checked)
+        Assert.Equal({4}, Asked())
 
         ' GO shows the tonic in red and the interval's name, and plays both.
         Dim Played As List(Of Integer) = NotesOn(Capture(Sub() F.CMD_GO.PerformClick()))
         Assert.Equal(2, Played.Count)
         Dim Tonic As New Note(CByte(Played(0)))
         Assert.Equal(Tonic.ToString, F.LBL_Tonique.Text)
-        Assert.Contains(F.LBL_Intervalle.Text, {"Seconde", "Tierce mineure", "Tierce majeure"})
+        Assert.Equal("Tierce majeure", F.LBL_Intervalle.Text)
         Assert.Equal(Color.Red, F.CtL_Octave.Color(Tonic.NoteID))
 
         ' A wrong key turns red, the right one green.

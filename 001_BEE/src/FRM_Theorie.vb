@@ -36,7 +36,7 @@ Public Class FRM_Theorie
             Interval.Active = False
         Next
         For Each CHK As CheckBox In PNL_IntervalsActivator.Controls
-            CHK_Interval_CheckedChanged(CHK, Nothing)
+            CType(Progress, Progress_BASE.IF_HasIntervalGenerator).IntervalGenerator(CHK.Tag).Active = CHK.Checked
         Next
 
 
@@ -46,7 +46,16 @@ Public Class FRM_Theorie
     ''' Each interval box carries its interval's size (an eIntervals value) in Tag.
     ''' </summary>
     Private Sub CHK_Interval_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_Seconde.CheckedChanged, CHK_Tiercemineure.CheckedChanged, CHK_Tiercemajeure.CheckedChanged, CHK_Quarte.CheckedChanged, CHK_Quinte.CheckedChanged, CHK_Sixte.CheckedChanged, CHK_Septieme.CheckedChanged
-        CType(Progress, Progress_BASE.IF_HasIntervalGenerator).IntervalGenerator(sender.Tag).Active = sender.Checked
+        Dim IntervalGenerator As IntervalGenerator = CType(Progress, Progress_BASE.IF_HasIntervalGenerator).IntervalGenerator
+        If sender.Checked = False Then
+            ' Active is not yet cleared here, so a count of one means this box was the last active
+            ' interval. Re-checking re-enters this handler, which stores Active = True.
+            If IntervalGenerator.CountActive <= 1 Then
+                MsgBox(Messages("[FR]Vous devez activer au moins un intervalle[EN]You have to activate at least one interval", Nothing), vbInformation)
+                sender.Checked = True
+            End If
+        End If
+        IntervalGenerator(sender.Tag).Active = sender.Checked
     End Sub
 
     Private Sub CMD_X_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_X.Click

@@ -73,6 +73,26 @@ Friend Module Helpers
     End Function
 
     ''' <summary>
+    ''' Clicks a button that opens Dialog with ShowDialog, runs Steps in the dialog, then closes it.
+    ''' </summary>
+    Public Sub OpenDialog(ByVal Button As Button, ByVal Dialog As Form, ByVal Steps As Action)
+        Dim Failure As Exception = Nothing
+        Dim Watch As New Timer With {.Interval = 10}
+        AddHandler Watch.Tick, Sub()
+                                   Watch.Stop()
+                                   Try
+                                       Steps()
+                                   Catch ex As Exception
+                                       Failure = ex
+                                   End Try
+                                   Dialog.Close()
+                               End Sub
+        Watch.Start()
+        Button.PerformClick()
+        If Failure IsNot Nothing Then Throw New Exception("In " & Dialog.Name, Failure)
+    End Sub
+
+    ''' <summary>
     ''' What the MIDI stand-in prints while Action runs.
     ''' </summary>
     Public Function Capture(ByVal Action As Action) As String

@@ -249,30 +249,47 @@ Public Class JobTests
 
     <Fact>
     Public Sub PerfectChords()
-        Dim F As New FRM_PerfectChords
-        F.Show()
+        Dim Main As New FRM_Main
+        Main.Show()
+        Dim F As FRM_PerfectChords = Global.BEE.My.MyProject.Forms.FRM_PerfectChords
         Dim Box = Function(Name As String) F.PNL_Chords.Controls.Cast(Of CheckBox).Single(Function(C) C.Text = Name)
         Dim Answer = Function(Name As String) F.PNL_Answers.Controls.Cast(Of Button).Single(Function(C) C.Text = Name)
-        Assert.True(Box("MAJ").Checked And Box("MIN").Checked)
-        Box("MAJ").Checked = False
-        Box("7").Checked = True
+        OpenDialog(Main.CMD_PerfectChords, F,
+                   Sub()
+                       Assert.True(Box("MAJ").Checked And Box("MIN").Checked)
+                       Box("MAJ").Checked = False
+                       Box("7").Checked = True
 
-        ' A minor or seventh chord on a tonic that keeps it on the piano; GO again replays it.
-        Dim Played As List(Of Integer) = GO(F.UC_GO_Button)
-        Dim Shape As String = String.Join(",", Played.Select(Function(N) N - Played(0)))
-        Assert.Contains(Shape, {"0,3,7", "0,4,7,10"})
-        Assert.InRange(Played.Max, 36, 83)
-        Assert.Equal(Played, GO(F.UC_GO_Button))
+                       ' A minor or seventh chord on a tonic that keeps it on the piano; GO again replays it.
+                       Dim Played As List(Of Integer) = GO(F.UC_GO_Button)
+                       Dim Shape As String = String.Join(",", Played.Select(Function(N) N - Played(0)))
+                       Assert.Contains(Shape, {"0,3,7", "0,4,7,10"})
+                       Assert.InRange(Played.Max, 36, 83)
+                       Assert.Equal(Played, GO(F.UC_GO_Button))
 
-        Call Answer(If(Shape = "0,3,7", "7", "MIN")).PerformClick()
-        Assert.Equal("OOPS", F.UC_Bravo.LBL_Message.Text)
-        Call Answer(If(Shape = "0,3,7", "MIN", "7")).PerformClick()
-        Assert.Equal("BRAVO", F.UC_Bravo.LBL_Message.Text)
-        Assert.Equal("1 / 2 = 50%", F.UC_Bravo.LBL_Score.Text)
+                       Call Answer(If(Shape = "0,3,7", "7", "MIN")).PerformClick()
+                       Assert.Equal("OOPS", F.UC_Bravo.LBL_Message.Text)
+                       Call Answer(If(Shape = "0,3,7", "MIN", "7")).PerformClick()
+                       Assert.Equal("BRAVO", F.UC_Bravo.LBL_Message.Text)
+                       Assert.Equal("1 / 2 = 50%", F.UC_Bravo.LBL_Score.Text)
 
-        F.CMD_Reponse.PerformClick()
-        Assert.Equal(Color.LightBlue, F.CtL_Piano.Color(CByte(Played(0))))
-        Assert.All(Played.Skip(1), Sub(N) Assert.Equal(Color.LightGreen, F.CtL_Piano.Color(CByte(N))))
+                       F.CMD_Reponse.PerformClick()
+                       Assert.Equal(Color.LightBlue, F.CtL_Piano.Color(CByte(Played(0))))
+                       Assert.All(Played.Skip(1), Sub(N) Assert.Equal(Color.LightGreen, F.CtL_Piano.Color(CByte(N))))
+                   End Sub)
+
+        ' Opened again: one box and one answer per chord, the boxes as they were left.
+        OpenDialog(Main.CMD_PerfectChords, F,
+                   Sub()
+                       Assert.Equal("Accords parfaits v" & ApplicationVersion(), F.Text)
+                       Assert.False(Box("MAJ").Checked)
+                       Assert.True(Box("7").Checked)
+                       Assert.Equal(F.PNL_Chords.Controls.Count, F.PNL_Answers.Controls.Count)
+                       Dim Played As List(Of Integer) = GO(F.UC_GO_Button)
+                       Call Answer(If(Played.Count = 4, "7", "MIN")).PerformClick()
+                       Assert.Equal("BRAVO", F.UC_Bravo.LBL_Message.Text)
+                       Assert.Equal("1 / 1 = 100%", F.UC_Bravo.LBL_Score.Text)
+                   End Sub)
     End Sub
 
     <Fact>

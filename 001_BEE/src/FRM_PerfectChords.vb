@@ -8,11 +8,11 @@ Public Class FRM_PerfectChords
     Private Answered As Boolean = True
     Private Chrono As New Stopwatch
 
-    Private Sub FRM_PerfectChords_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Text &= ApplicationVersion()
-        MIDIMaster.AutoNotesOFFDelayms = 2000
-        Stats_Master.Clear()
+    Public Sub New()
+        InitializeComponent()
 
+        ' Built once: FRM_Main shows the same window again, which runs Load again.
+        Text &= ApplicationVersion()
         ' Chords start disabled; the two plainest are asked first.
         Progress("MAJ") = True
         Progress("MIN") = True
@@ -25,7 +25,11 @@ Public Class FRM_PerfectChords
             AddHandler CMD.Click, AddressOf CMD_Answer_Click
             PNL_Answers.Controls.Add(CMD)
         Next
+    End Sub
 
+    Private Sub FRM_PerfectChords_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MIDIMaster.AutoNotesOFFDelayms = 2000
+        Stats_Master.Clear()
         UC_Bravo.UpdateData()
         UC_Bravo.UpdateMessage("", True)
     End Sub

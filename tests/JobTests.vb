@@ -294,6 +294,14 @@ Public Class JobTests
 
     <Fact>
     Public Sub OneWindowForAll()
+        ' Before any menu choice, GO and a key do nothing wrong and X closes the window.
+        Dim First As FRM_A_Unique_form = Global.BEE.My.MyProject.Forms.FRM_A_Unique_form
+        First.Visible = True
+        First.UC_GO_Button.CMD_GO.PerformClick()
+        PressKey(First.UC_Piano.CtL_Piano, 60)
+        First.CMD_X.PerformClick()
+        Assert.True(First.IsDisposed)
+
         Dim F As FRM_A_Unique_form = Global.BEE.My.MyProject.Forms.FRM_A_Unique_form
         F.Visible = True
 

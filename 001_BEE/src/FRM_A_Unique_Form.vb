@@ -2,7 +2,7 @@ Public Class FRM_A_Unique_form
     Private FormLoaded As Boolean = False
     Private _Progressdonttouchlocalvariable As Progress_BASE
     ''' <summary>
-    ''' Defaults to Mono, but no layout or Progress is applied until SetProfile runs.
+    ''' Defaults to Mono, which Load applies through SetProfile as the menu does.
     ''' </summary>
     Private _CurProfile As eProfiles = eProfiles.PerfectPitch_Mono
     Private UCBroadcaster As UserControlBroadcaster
@@ -16,6 +16,7 @@ Public Class FRM_A_Unique_form
         ' UCBroadcaster exists only after Load, so calling SetProfile or setting Progress
         ' before the form loads fails on Nothing.
         UCBroadcaster = New UserControlBroadcaster(Me)
+        SetProfile(_CurProfile)
 
 
         FormLoaded = True

@@ -70,8 +70,8 @@ Partial Public Class FRM_Main
         ByVal e As System.EventArgs) _
         Handles CMD_MIDI.Click
 
-        ' Options
-        FRM_Settings.ShowDialog()
+        ' Options; Abort when a new language is to take effect at once (FRM_Settings).
+        If FRM_Settings.ShowDialog() = DialogResult.Abort Then Application.Exit()
 
     End Sub
 #End Region

@@ -107,7 +107,11 @@ Public Class FRM_Settings
             If (Rad.Checked) Then
                 My.Settings.Langue = New_Lang
                 If (MsgBox(Messages("[FR]Vous devez redémarrer l'application pour que les changements prennent effet. Redémarrer maintenant ?[EN]You have restart the application for changes to take effect. Restart now?", New_Lang), MsgBoxStyle.YesNo) = MsgBoxResult.Yes) Then
-                    Application.Restart()
+                    ' Under Mono, Restart called from this dialog leaves BEE running with no window, and the
+                    ' new BEE hands itself over to it as the single instance and ends. Abort has the main menu
+                    ' end BEE, which saves the settings; BEE starts again once it has ended.
+                    AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Application.Restart()
+                    Me.DialogResult = DialogResult.Abort
                 End If
             End If
 

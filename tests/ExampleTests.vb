@@ -9,9 +9,10 @@ Public Class ExampleTests
         Dim Line = Function(Start As String) Lines.Single(Function(L) L.StartsWith(Start)).Substring(Start.Length).Trim
 
         ' Each key shows its frequency; an octave up doubles it.
-        Assert.Equal("440.00", Line("CTL_Piano.ShowFreq(2), octave 0:").Split(" "c)(8))
-        Assert.Equal("880.00", Line("CTL_Piano.ShowFreq(2), octave 1:").Split(" "c)(8))
-        Assert.Equal("138.59 146.83 155.56 164.81 174.61 185.00 196.00 207.65 220.00 233.08 246.94 261.63", Line("CTL_Octave.ShowFreq(1):"))
+        Dim Octave0() As String = Line("CTL_Piano.ShowFreq(2), octave 0:").Split(" "c)
+        Assert.Equal({"261.63", "440.00", "493.88"}, {Octave0(0), Octave0(9), Octave0(11)})
+        Assert.Equal("880.00", Line("CTL_Piano.ShowFreq(2), octave 1:").Split(" "c)(9))
+        Assert.Equal("130.81 138.59 146.83 155.56 164.81 174.61 185.00 196.00 207.65 220.00 233.08 246.94", Line("CTL_Octave.ShowFreq(1):"))
 
         Assert.Contains("LoadState(DataGridView): Note Width=150 DisplayIndex=0 Visible=True", Lines)
         Assert.Contains("LoadState(DataGridView): Score Width=100 DisplayIndex=1 Visible=False", Lines)

@@ -285,8 +285,14 @@ Public Class JobTests
                        Assert.False(Box("MAJ").Checked)
                        Assert.True(Box("7").Checked)
                        Assert.Equal(F.PNL_Chords.Controls.Count, F.PNL_Answers.Controls.Count)
+
+                       ' An augmented chord: a major third and a raised fifth.
+                       Box("AUG").Checked = True
+                       Box("MIN").Checked = False
+                       Box("7").Checked = False
                        Dim Played As List(Of Integer) = GO(F.UC_GO_Button)
-                       Call Answer(If(Played.Count = 4, "7", "MIN")).PerformClick()
+                       Assert.Equal({0, 4, 8}, Played.Select(Function(N) N - Played(0)))
+                       Call Answer("AUG").PerformClick()
                        Assert.Equal("BRAVO", F.UC_Bravo.LBL_Message.Text)
                        Assert.Equal("1 / 1 = 100%", F.UC_Bravo.LBL_Score.Text)
                    End Sub)

@@ -144,7 +144,7 @@ Public Class ChordGenerator
     Private Sub InitChords()
         MyBase.Add(New Chord("MAJ", "1,3,5"))
         MyBase.Add(New Chord("MIN", "1,b3,5"))
-        MyBase.Add(New Chord("AUG", "1,#3,#5"))
+        MyBase.Add(New Chord("AUG", "1,3,#5"))
         MyBase.Add(New Chord("DIM", "1,b3,b5"))
         MyBase.Add(New Chord("SUS2", "1,2,5"))
         MyBase.Add(New Chord("SUS4", "1,4,5"))

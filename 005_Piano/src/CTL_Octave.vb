@@ -173,9 +173,9 @@ Public Class CTL_Octave
     End Sub
 
     Private Function CalcFreq(ByVal Octave As Byte, ByVal Note As Byte) As Single
-        ' Note 8 gives exactly 110 * 2^Octave, doubling with each octave, and each semitone up or
-        ' down multiplies by 2^(1/12). For Octave 1, Note 0: 220 * 2^(-8/12) = 138.59.
-        CalcFreq = Math.Round(110 * 2 ^ Octave * 2 ^ ((Note + 1 - 9) / 12), 2)        'Rounded to 2 decimal places
+        ' Note 9 (LA) gives exactly 110 * 2^Octave, doubling with each octave, and each semitone up or
+        ' down multiplies by 2^(1/12). For Octave 1, Note 0: 220 * 2^(-9/12) = 130.81.
+        CalcFreq = Math.Round(110 * 2 ^ Octave * 2 ^ ((Note - 9) / 12), 2)        'Rounded to 2 decimal places
         Return CalcFreq
     End Function
 

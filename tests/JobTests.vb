@@ -45,6 +45,10 @@ Public Class JobTests
         Dim Asked As Integer = GO(F.UC_GO_Button).Single
         PressKey(F.CtL_Piano, Other(Enumerable.Range(0, 128).Where(Function(M) M Mod 12 = Asked Mod 12)))
         Assert.Equal("OOPS", F.UC_Bravo.LBL_Message.Text)
+        ' A key's note-off and a controller message are no answers.
+        Receive(128, CByte(Asked), 64)
+        Receive(176, 40, 100)
+        Assert.Equal("0 / 1 = 0%", F.UC_Bravo.LBL_Score.Text)
 
         ' A MIDI key in another octave is right, octave faults being off.
         Receive(144, CByte(If(Asked < 72, Asked + 12, Asked - 12)), 100)
@@ -61,16 +65,25 @@ Public Class JobTests
         Assert.Single(NotesOn(Capture(Sub() Receive(176, 64, 127))))
         F.CMD_Reset.PerformClick()
         Assert.Equal("0 / 0 = 0%", F.UC_Bravo.LBL_Score.Text)
+
+        ' With AUTO, the button shows GO again once the note is found.
+        F.UC_GO_Button.AutoGO = True
+        Receive(144, F.Progress.CurPattern(0).MIDI, 100)
+        Assert.Equal("GO", F.UC_GO_Button.CMD_GO.Text)
     End Sub
 
     <Fact>
     Public Sub NotesPanelIsSavedAndRestored()
+        ' Notes never saved before.
+        Settings.NotesActives = Nothing
         Dim F As New FRM_PerfectPitch_Monophony
         F.Show()
         F.UC_old_NotesToUse.CHK_DO.Checked = False
         Assert.False(F.CtL_Piano.Enable(48))
         F.CMD_X.PerformClick()
         Assert.DoesNotContain("DO", Settings.NotesActives.Cast(Of String))
+        ' The closed window no longer hears the pedal.
+        Assert.Empty(NotesOn(Capture(Sub() Receive(176, 64, 127))))
 
         Dim Reopened As New FRM_PerfectPitch_Monophony
         Reopened.Show()
@@ -112,6 +125,10 @@ Public Class JobTests
         Call If(Played.Contains(62), F.CMD_No, F.CMD_Yes).PerformClick()
         Assert.Equal("OOPS", F.UC_Bravo.LBL_Message.Text)
         Assert.Equal("1 / 2 = 50%", F.UC_Bravo.LBL_Score.Text)
+
+        ' The closed window no longer hears the pedal.
+        F.Close()
+        Assert.Empty(NotesOn(Capture(Sub() Receive(176, 64, 127))))
     End Sub
 
     <Fact>
@@ -160,8 +177,10 @@ Public Class JobTests
         Assert.Equal(1, Meter.NeedleCount)
         Assert.Equal(1200, Meter.NeedleValue(0))
 
-        ' Écoute: a piano key plays its note, the buttons bend it by steps.
+        ' Écoute: a piano key plays its note, the buttons bend it by steps. The statistics and
+        ' their meters are cleared.
         F.CMB_Mode.SelectedIndex = 1
+        Assert.Equal(0, Meter.NeedleCount)
         F.CMB_Note.SelectedIndex = 1
         Assert.Contains(64, NotesOn(Capture(Sub() PressKey(F.CtL_Piano, 64))))
         Assert.True(F.CMD_Plus25.Visible)
@@ -300,7 +319,9 @@ Public Class JobTests
 
     <Fact>
     Public Sub OneWindowForAll()
-        ' Before any menu choice, GO and a key do nothing wrong and X closes the window.
+        ' Before any menu choice, GO and a key do nothing wrong and X closes the window, saving
+        ' notes never saved before.
+        Settings.NotesActives = Nothing
         Dim First As FRM_A_Unique_form = Global.BEE.My.MyProject.Forms.FRM_A_Unique_form
         First.Visible = True
         First.UC_GO_Button.CMD_GO.PerformClick()
@@ -331,12 +352,27 @@ Public Class JobTests
         Assert.Equal(Color.LightGreen, F.UC_Piano.CtL_Piano.Color(Asked(1).MIDI))
         Assert.True(F.Progress.DoneGuessing)
 
+        ' An exercise with a single interval keeps it alone, with no message.
+        Dim One As New Progress_Theory_Interval
+        Dim Intervals As IntervalGenerator = CType(One, Progress_BASE.IF_HasIntervalGenerator).IntervalGenerator
+        For Idx As Integer = 0 To 12
+            Intervals(Idx).Active = (Idx = eIntervals.Quinte)
+        Next
+        Assert.Null(AnswerMessage(Sub() F.Progress = One))
+        Assert.Equal(1, Intervals.CountActive)
+
         ' Tuning: the accepted guess goes to the note's meter.
         F.UC_Menu.TuningToolStripMenuItem.PerformClick()
         Assert.Contains("pitch wheel", Capture(Sub() F.UC_GO_Button.CMD_GO.PerformClick()))
         Dim Tonic As Integer = F.Progress.CurPattern(0).NoteID
         F.UC_Tuner.CMD_Accept.PerformClick()
         Assert.Equal(2, F.UC_Tuning_Stats.Controls.OfType(Of VuMeter.CTL_VuMeter).Single(Function(V) CInt(V.Tag) = Tonic).NeedleCount)
+        ' Practice brings a bent note back to the centre.
+        F.UC_Tuner.Value = 0.5
+        Assert.Contains("MIDI out: pitch wheel 8192", Capture(Sub() F.UC_Tuner.CMB_Mode.SelectedIndex = 1))
+        ' The octave combo clears octave faults, set in the one-note layout, here too.
+        F.UC_NotesToUse.CMB_Octaves.SelectedIndex = 1
+        Assert.False(F.UC_NotesToUse.CHK_Octave.Checked)
 
         ' The instrument menu.
         Dim Violin As ToolStripItem = F.UC_Menu.InstrumentToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem).Single(Function(I) I.Text = "Violin")

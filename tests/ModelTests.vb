@@ -59,6 +59,18 @@ Public Class ModelTests
         Assert.Equal(Messages("[FR]Quinte[EN]Perfect fifth"), Patt.Interval.ToString)
     End Sub
 
+    Private Enum Declared
+        <EnumWDesc("two")> Two = 2
+        <EnumWDesc("one")> One = 1
+    End Enum
+
+    <Fact>
+    Public Sub EnumDescriptionsGoWithTheirValues()
+        Dim Descs As Dictionary(Of Object, Object) = EnumWDesc.GetDescs(GetType(Declared))
+        Assert.Equal("one", Descs(Declared.One))
+        Assert.Equal("two", Descs(Declared.Two))
+    End Sub
+
     <Fact>
     Public Sub MessagesPickTheLanguage()
         Const Text As String = "[FR]Bonjour [EN]Hello "

@@ -67,6 +67,13 @@ Public Class ProgressTests
         Assert.True(P.Digest(Asked(2)))
         Assert.Equal(3, P.CurGuessQuality)
         Assert.True(P.DoneGuessing)
+
+        ' An even number of notes found is a right answer too.
+        Stats_Master.Clear()
+        Asked = P.GeneratePattern(2)
+        P.Digest(Asked(0))
+        P.Digest(Asked(1))
+        Assert.Equal(1, Stats_Master.CalcWinStripLen)
     End Sub
 
     <Fact>

@@ -253,12 +253,13 @@ Public Class CLS_MIDI_Master
         Dim x As Single
 
         ' BendCent is a fraction of the wheel range around the centre 8192: 0 gives 8192, -0.5
-        ' gives 4096, and 0.5 gives 12288.
+        ' gives 4096, and 0.5 gives 12288. The value goes out in two 7-bit data bytes, low first,
+        ' so the wheel's top is 16383, which a bend of 1 gives.
         x = BendCent * 8192 + 8192
-        TotalBend = CInt(x)
-        LSB = Int(TotalBend / 256)
-        MSB = (TotalBend Mod 256)
-        _MIDI_OutInst.SendMessage(MIDIWrapper.MIDIStatusMessages.PitchWheelChange, MSB, LSB, 0)
+        TotalBend = Math.Min(CInt(x), 16383)
+        MSB = Int(TotalBend / 128)
+        LSB = (TotalBend Mod 128)
+        _MIDI_OutInst.SendMessage(MIDIWrapper.MIDIStatusMessages.PitchWheelChange, LSB, MSB, 0)
 
     End Sub
 
@@ -332,10 +333,10 @@ Public Class CLS_MIDI_Master
         With RawMIDI
 
             'suppress pedal noise
-            If .Data1 = 64 And .Data2 = 127 Then BakedMIDI.Pedal = True
+            If (.Status And &HF0) = &HB0 And .Data1 = 64 And .Data2 = 127 Then BakedMIDI.Pedal = True
 
-            ' Every message is raised, pedal ones included. Pedal marks only Data1 64 with Data2
-            ' 127, whatever the status byte.
+            ' Every message is raised, pedal ones included. Pedal marks only a control change 64
+            ' with Data2 127.
             RaiseEvent MIDIevt(.Channel, .Status, .Data1, .Data2, .Data3, BakedMIDI)
         End With
     End Sub

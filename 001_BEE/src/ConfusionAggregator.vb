@@ -1,19 +1,19 @@
 Public Class ConfusionAggregator
 
-    Private _Confusions As New Dictionary(Of String, Confusion)()
+    Private _Confusions As New Dictionary(Of Tuple(Of String, String), Confusion)()
 
     Public Sub Add(ByVal Truth As String, ByVal Confusion As String)
         Dim C As Confusion = Nothing
         ' Confusion is a class, so raising C.Count updates the entry already stored in the
         ' dictionary without re-adding it.
-        If _Confusions.TryGetValue(Truth + Confusion, C) Then
+        If _Confusions.TryGetValue(Tuple.Create(Truth, Confusion), C) Then
             C.Count += 1
         Else
             C = New Confusion()
             C.Truth = Truth
             C.ConfusedWith = Confusion
             C.Count = 1
-            _Confusions.Add(Truth + Confusion, C)
+            _Confusions.Add(Tuple.Create(Truth, Confusion), C)
         End If
     End Sub
 

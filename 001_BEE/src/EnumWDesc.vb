@@ -13,10 +13,9 @@ Public Class EnumWDesc
     Public Shared Function GetDescs(ByRef Enumeration As Type) As Dictionary(Of Object, Object)
         Dim R As New Dictionary(Of Object, Object)
         Dim Enums As Array = System.Enum.GetValues(Enumeration)
-        Dim Fields() As System.Reflection.FieldInfo = Enumeration.GetFields
         For X As Integer = 0 To Enums.Length - 1
-            ' X + 1 skips the value__ field and assumes fields follow GetValues order.
-            Dim Descs() As EnumWDesc = CType(Fields(X + 1).GetCustomAttributes(GetType(EnumWDesc), False), EnumWDesc())
+            ' Each value's own field, found by its name, holds its description.
+            Dim Descs() As EnumWDesc = CType(Enumeration.GetField(System.Enum.GetName(Enumeration, Enums(X))).GetCustomAttributes(GetType(EnumWDesc), False), EnumWDesc())
             If Descs.Length = 0 Then
                 R.Add(Enums(X), "")
             Else

@@ -59,12 +59,14 @@ Public Class FRM_PerfectPitch_Distinction
             Exit Sub
         End If
 
-        ' Only notes 36 to 83 are handled, the same 48 notes that RefreshDisplayActiveNotes
-        ' enables; anything outside is ignored.
-        If Data1 >= 36 And Data1 < 84 Then
-            ' A note-on with velocity 0 counts as a release, so it stops the note and is passed on
-            ' as a key up.
-            If Data2 = 0 Then
+        ' Only note-off and note-on messages (status &H80 to &H9F) for notes 36 to 83 are
+        ' handled, the same 48 notes that RefreshDisplayActiveNotes enables; anything else is
+        ' ignored.
+        If (Status And &HE0) = &H80 And Data1 >= 36 And Data1 < 84 Then
+            ' A note-off, or a note-on with velocity 0, counts as a release, so it stops the note
+            ' and is passed on as a key up.
+            Dim Release As Boolean = (Status And &HF0) = &H80 Or Data2 = 0
+            If Release Then
                 MIDIMaster.StopNote(Data1)
             Else
                 If My.Settings.MIDI_Echo Then
@@ -72,7 +74,7 @@ Public Class FRM_PerfectPitch_Distinction
                 End If
             End If
 
-            UserInputMIDI(Data1, Data2 = 0)
+            UserInputMIDI(Data1, Release)
         End If
 
     End Sub

@@ -73,13 +73,13 @@ Public Class FRM_PerfectPitch_Monophony
         If BakedMIDI.Pedal Then
             GO() : Return
         End If
-        ' Only MIDI notes 36 to 83 are handled, the 48 keys of the 4-octave piano starting at
-        ' octave 2. Anything outside is ignored.
-        If Data1 >= 36 And Data1 < 84 Then
+        ' Only note-off and note-on messages (status &H80 to &H9F) for MIDI notes 36 to 83 are
+        ' handled, the 48 keys of the 4-octave piano starting at octave 2. Anything else is ignored.
+        If (Status And &HE0) = &H80 And Data1 >= 36 And Data1 < 84 Then
             Dim NoteID As Byte = Data1
-            ' A Data2 of 0 is taken as a key release, as in MIDI where a note-on with velocity 0
-            ' means note-off.
-            If Data2 = 0 Then
+            ' A note-off, or a Data2 of 0, is taken as a key release, as in MIDI where a note-on
+            ' with velocity 0 means note-off.
+            If (Status And &HF0) = &H80 Or Data2 = 0 Then
                 CtL_Piano.ResetColor(NoteID)
             Else
                 CtL_Piano.Color(NoteID) = Color.LightGreen

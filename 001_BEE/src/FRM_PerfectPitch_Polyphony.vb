@@ -54,7 +54,7 @@ Public Class FRM_PerfectPitch_Polyphony
             If bRight = True Then
                 CTL_Piano_Helper_AI_Colors.Colorize(CtL_Piano, New Pattern(N1))
                 Stats_GoodCnt += 1
-                UC_GO_Button.State = UC_GO_Button.eState.Go
+                If Progress_Poly.DoneGuessing Then UC_GO_Button.State = UC_GO_Button.eState.Go
             Else
                 CTL_Piano_Helper_AI_Colors.ColorizeBad(CtL_Piano, New Pattern(N1))
             End If

@@ -142,7 +142,8 @@ Public Class FRM_TuneIt
 
             PlayLastNote()
         End If
-        CTL_Tuner.Enabled = True
+        ' The slider stays off once an exercise answer is scored.
+        CTL_Tuner.Enabled = Progress.Guessing Or Progress.Mode = CLS_ProgressTuning.eModes.Ecoute
         ' Runs in both modes. It resets the slider range to the current bend range and moves the
         ' slider to the note's bend.
         _Tuner.Init(Progress.BendRange.Bottom, _LastNote.Bend, Progress.BendRange.Top)
@@ -189,8 +190,11 @@ Public Class FRM_TuneIt
                 CMD_Centre.Visible = True
                 CMD_Plus25.Visible = True
                 CMD_Plus50.Visible = True
-                ' Entering listening mode clears the exercise statistics.
+                ' Entering listening mode clears the exercise statistics and their gauges.
                 Progress.ResetStats()
+                For Each VU As CTL_VuMeter In _VuMeters
+                    VU.RemoveNeedles()
+                Next
 
             Case CLS_ProgressTuning.eModes.Exercice
                 CMD_Moins50.Visible = False
@@ -261,16 +265,16 @@ Public Class FRM_TuneIt
 
     ''' <summary>
     ''' Uses SetValue rather than Value so that dragging does not push the value back into the
-    ''' scrollbar.
+    ''' scrollbar. The scrollbar takes e.NewValue only after this event.
     ''' </summary>
     Private Sub CTL_Tuner_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles CTL_Tuner.Scroll
-        _Tuner.SetValue(CTL_Tuner.Value)
+        _Tuner.SetValue(e.NewValue)
         If Progress.Mode = CLS_ProgressTuning.eModes.Ecoute Then
             'Met à jour l'affichage
             RefreshDisplay()
         End If
         ' The title shows the raw bend. For example, 5000 is shown as 0.5.
-        Me.Text = (CTL_Tuner.Value / 10000).ToString
+        Me.Text = (e.NewValue / 10000).ToString
 
     End Sub
 

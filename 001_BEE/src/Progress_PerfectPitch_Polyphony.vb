@@ -41,11 +41,11 @@ Public Class Progress_PerfectPitch_Polyphony
             End If
         Next
 
-        ' Once every question note is found, one stat is stored and the accumulator is emptied for
-        ' the next question. Wrong notes stay in the stored answer.
+        ' Once every question note is found, one stat is stored as a right answer and the
+        ' accumulator is emptied for the next question. Wrong notes stay in the stored answer.
         If CurGuessQuality = Me.CurPattern.Count Then
             _DoneGuessing = True
-            Stats_Master.Add(Me.CurPattern, CurPattern, CurGuessQuality, Chrono)
+            Stats_Master.Add(Me.CurPattern, CurPattern, Stats_Master.ebmpGuessQuality.Guess_Result, Chrono)
             CurPattern = New Pattern() 'Reinitialize
         End If
 

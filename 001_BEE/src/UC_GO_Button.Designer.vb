@@ -9,6 +9,10 @@ Partial Class UC_GO_Button
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then
+                TMR_AutoRepeat.Dispose()
+                TMR_AutoGODelay.Dispose()
+            End If
         Finally
             MyBase.Dispose(disposing)
         End Try

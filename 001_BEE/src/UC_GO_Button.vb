@@ -71,10 +71,9 @@ Public Class UC_GO_Button
                 ' waiting for the user.
                 If (AutoGO = True) Then           'Time out second then do auto go
                     DoAutoGO()
-                Else
-                    CMD_GO.Text = "GO"
-                    TMR_AutoRepeat.Stop()
                 End If
+                CMD_GO.Text = "GO"
+                TMR_AutoRepeat.Stop()
             End If
             If (_State = eState.Rego) Then
                 If (AutoRepeatEnabled = True) Then            'Set Auto re-go if enabled

@@ -17,9 +17,9 @@ Public Class UC_IntervalsToUse
         ' The designer's initial Checked values fire this before SetDynamicObjects runs.
         If ProgressWithIG Is Nothing Then Exit Sub
         If sender.checked = False Then
-            ' Active is not yet cleared here, so a count of one means this box was the last active
-            ' interval.
-            If ProgressWithIG.IntervalGenerator.CountActive <= 1 Then
+            ' Active is not yet cleared here, so a count of one, with this box's interval active,
+            ' means this box was the last active interval.
+            If ProgressWithIG.IntervalGenerator(sender.Tag).Active And ProgressWithIG.IntervalGenerator.CountActive <= 1 Then
                 MsgBox(Messages("[FR]Vous devez activer au moins un intervalle[EN]You have to activate at least one interval", Nothing), vbInformation)
                 ' Re-checking re-enters this handler, which stores Active = True and raises
                 ' SetupChanged before this call goes on.

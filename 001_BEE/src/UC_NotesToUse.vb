@@ -95,7 +95,10 @@ Public Class UC_NotesToUse
 
         Dim P As Progress_PerfectPitch_Monophony
 
-        P = Progress
+        ' Only the one-note exercise has octave faults; the octave combo also clears the box in
+        ' the other exercises.
+        P = TryCast(Progress, Progress_PerfectPitch_Monophony)
+        If P Is Nothing Then Exit Sub
         P.FautesOctave = CHK_Octave.Checked
 
     End Sub
@@ -192,7 +195,9 @@ Public Class UC_NotesToUse
 
     Private Sub NotesActivesSave()
         Dim chk As CheckBox
-        ' Rebuilt from scratch, in ascending degree order, holding only the checked notes.
+        ' Rebuilt from scratch, in ascending degree order, holding only the checked notes. The
+        ' setting may still be Nothing, as NotesActivesLoad allows.
+        If My.Settings.NotesActives Is Nothing Then My.Settings.NotesActives = New Specialized.StringCollection
         My.Settings.NotesActives.Clear()
         With New Note
             For degre = 0 To 11

@@ -64,7 +64,8 @@ Public Class UC_Tuner
 
     Public Sub Reset()
         _Window = New Window(-1, 1)
-        _Value = 0
+        ' Through the setter, so the sound is bent back to the centre too.
+        Value = 0
     End Sub
 
     ''' <summary>
@@ -143,7 +144,8 @@ Public Class UC_Tuner
     End Sub
 
     Private Sub HScrollBar_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar.Scroll
-        Dim scrollvalue As Integer = sender.value
+        ' The scroll bar takes e.NewValue only after this event.
+        Dim scrollvalue As Integer = e.NewValue
         Me.Value = CSng(scrollvalue / 1000 * _Window.Width + _Window.Start)
         RaiseEvent UserInput(IF_UserControl_UserInput.eInputType.Tuning, Me.Value)
     End Sub
@@ -187,6 +189,7 @@ Public Class UC_Tuner
         ' Val reads the leading number of the caption, so "-25" gives -0.25; a caption with no
         ' leading number gives 0.
         Me.Value = CSng((Val(sender.text) / 100))
+        ApplyValueToTunerControl()
     End Sub
 
     Public ReadOnly Property bmpUC_Type() As eBmpUC_Type Implements IF_UserControl.bmpUC_Type

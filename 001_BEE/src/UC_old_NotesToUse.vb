@@ -166,6 +166,8 @@ Public Class UC_old_NotesToUse
     End Sub
 
     Private Sub NotesActivesSave()
+        ' The setting may still be Nothing, as NotesActivesLoad allows.
+        If My.Settings.NotesActives Is Nothing Then My.Settings.NotesActives = New Specialized.StringCollection
         My.Settings.NotesActives.Clear()
         Dim ch As CheckBox
         Dim n As New Note

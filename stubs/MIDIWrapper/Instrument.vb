@@ -118,11 +118,12 @@ Public Class Instrument
     End Sub
 
     ''' <summary>
-    ''' A pitch wheel message carries its value as Data1 + Data2 * 256, as its caller splits it.
+    ''' A pitch wheel message carries its value in two 7-bit data bytes, as MIDI has it:
+    ''' Data1 + Data2 * 128.
     ''' </summary>
     Public Sub SendMessage(ByVal Status As MIDIStatusMessages, ByVal Data1 As Integer, ByVal Data2 As Integer, ByVal Data3 As Integer)
         If Status = MIDIStatusMessages.PitchWheelChange Then
-            Send("pitch wheel " & (Data1 + Data2 * 256))
+            Send("pitch wheel " & (Data1 + Data2 * 128))
         Else
             Send("message " & CInt(Status) & " " & Data1 & " " & Data2 & " " & Data3)
         End If

@@ -88,6 +88,7 @@ Public Class LibraryTests
 
     Public Class Settings
         Public Name As String
+        Public ReadOnly Property Kind As String = "Settings"
         Public Property Count As Integer
         Public Enabled As Boolean
         Public Align As ContentAlignment
@@ -127,5 +128,10 @@ Public Class LibraryTests
         Assert.Equal(7, Result.Count)
         Assert.True(Result.Enabled)
         Assert.Equal(ContentAlignment.BottomRight, Result.Align)
+
+        ' Saved by type, the read-only property is listed too and the others still load.
+        Dim ByType As Object = New Settings
+        FormProfiler.PartialObjectSerializer.LoadState(FormProfiler.PartialObjectSerializer.SaveState("S", Source, GetType(Settings)), ByType)
+        Assert.Equal(7, CType(ByType, Settings).Count)
     End Sub
 End Class

@@ -169,8 +169,9 @@ Public Class PartialObjectSerializer
     End Function
 
     Private Shared Function EnumProps(ByRef T As Type) As String()
-        ' This lists public properties only, including read-only ones. Fields are not listed.
-        Dim Members() As MemberInfo = T.GetProperties
+        ' This lists public properties only, including read-only ones but not indexed ones. Fields
+        ' are not listed.
+        Dim Members() As MemberInfo = T.GetProperties.Where(Function(P) P.GetIndexParameters.Length = 0).ToArray
         Dim I As Integer
         Dim FielList(Members.Length - 1) As String
         For I = 0 To Members.Length - 1
@@ -213,14 +214,15 @@ Public Class PartialObjectSerializer
                 memFld.SetValue(Obj, String2Any(XMLAtt.Value, memFld.FieldType))
             Case System.Reflection.MemberTypes.Property
                 memPrp = CType(Members(0), PropertyInfo)
-                memPrp.SetValue(Obj, String2Any(XMLAtt.Value, memPrp.PropertyType), Nothing)
+                ' A read-only property, saved with the others, is not set back.
+                If memPrp.CanWrite Then memPrp.SetValue(Obj, String2Any(XMLAtt.Value, memPrp.PropertyType), Nothing)
         End Select
     End Sub
 
     Private Shared Function String2Any(ByRef S As String, ByRef DestType As Type) As Object
         ' Enums are read back through CLng. CStr writes an enum as its number, so a saved value
         ' such as "2" converts back.
-        If DestType.BaseType.FullName = "System.Enum" Then
+        If DestType.IsEnum Then
             Return System.Enum.ToObject(DestType, CLng(S))
         End If
 

@@ -45,6 +45,9 @@ Public Class CTL_VuMeter
             AiguilleFigure.Transform(Matrice)
 
             Graphics.DrawPath(AiguillePinceau, AiguilleFigure)
+            AiguillePinceau.Dispose()
+            AiguilleFigure.Dispose()
+            Matrice.Dispose()
 
         End Sub
         Private Function GetNeedleAngle() As Single
@@ -78,6 +81,7 @@ Public Class CTL_VuMeter
             For i As Integer = 0 To _AiguilleCnt - 1
                 _Aiguilles(i).MinValue = value
             Next
+            Invalidate()
         End Set
     End Property
     Public Property MaxValue() As Integer
@@ -91,6 +95,7 @@ Public Class CTL_VuMeter
             For i As Integer = 0 To _AiguilleCnt - 1
                 _Aiguilles(i).MaxValue = value
             Next
+            Invalidate()
         End Set
     End Property
     Default Public Property NeedleValue(ByVal Index As Integer) As Integer
@@ -108,6 +113,7 @@ Public Class CTL_VuMeter
         End Get
         Set(ByVal value As Color)
             _Aiguilles(Index).Color = value
+            Invalidate()
         End Set
     End Property
     Public Sub NewNeedle(ByVal Value As Integer, ByVal Color As Color)
@@ -142,6 +148,7 @@ Public Class CTL_VuMeter
         End Get
         Set(ByVal value As Color)
             _CadranColor = value
+            Invalidate()
         End Set
     End Property
 
@@ -174,6 +181,8 @@ Public Class CTL_VuMeter
         CadranFigure.CloseFigure()
 
         e.Graphics.DrawPath(CadranPinceau, CadranFigure)
+        CadranPinceau.Dispose()
+        CadranFigure.Dispose()
     End Sub
 
 End Class

@@ -142,8 +142,9 @@ Public Class FRM_TuneIt
 
             PlayLastNote()
         End If
-        ' The slider stays off once an exercise answer is scored.
-        CTL_Tuner.Enabled = Progress.Guessing Or Progress.Mode = CLS_ProgressTuning.eModes.Ecoute
+        ' A note drawn in either mode turns the slider on; once an exercise answer is scored it
+        ' stays off, as set above.
+        If Progress.Guessing Then CTL_Tuner.Enabled = True
         ' Runs in both modes. It resets the slider range to the current bend range and moves the
         ' slider to the note's bend.
         _Tuner.Init(Progress.BendRange.Bottom, _LastNote.Bend, Progress.BendRange.Top)

@@ -1,5 +1,3 @@
-Imports BestEarExerciser.ProgressDictionary
-
 Public Class FRM_Theorie
 
     Dim Progress As New BEE.Progress_Theory_Interval

@@ -1,6 +1,4 @@
 Imports VuMeter
-Imports MIDIWrapper
-Imports System.Windows.Forms
 
 Public Class FRM_TuneIt
 

@@ -1,13 +1,3 @@
-#Region "USING"
-Imports System.ComponentModel
-
-Imports BEE.My
-Imports BEE.My.Resources
-
-Imports FormProfiler.COM_ControlProfiler
-
-#End Region
-
 Public Class UC_NotesToUse
     Implements IF_UserControl
     Implements IF_UserControl_Setup

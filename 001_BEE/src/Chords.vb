@@ -122,7 +122,7 @@ Public Class ChordGenerator
         End Set
     End Property
     Public Function GenerateChord() As Chord
-        Dim coord As New Random
+        Dim RND As New Random
         Dim ActiveChord As New ArrayList
         For Each Chord As Chord In Me
             If Chord.Active Then
@@ -131,7 +131,7 @@ Public Class ChordGenerator
         Next
         ' At least one chord must be active; with none, Next(0, 0) returns 0 and indexing the
         ' empty list throws.
-        Return CType(ActiveChord(coord.Next(0, ActiveChord.Count)), Chord)
+        Return CType(ActiveChord(RND.Next(0, ActiveChord.Count)), Chord)
     End Function
     Public Sub New()
 

@@ -1,6 +1,6 @@
 Public Class FRM_A_Unique_form
     Private FormLoaded As Boolean = False
-    Private _Progressdonttouchlocalvariable As Progress_BASE
+    Private _Progress As Progress_BASE
     ''' <summary>
     ''' Defaults to Mono, which Load applies through SetProfile as the menu does.
     ''' </summary>
@@ -113,10 +113,10 @@ Public Class FRM_A_Unique_form
 
     Public Property Progress() As Progress_BASE
         Get
-            Return _Progressdonttouchlocalvariable
+            Return _Progress
         End Get
         Set(ByVal Value As Progress_BASE)
-            _Progressdonttouchlocalvariable = Value
+            _Progress = Value
             ' Go through this setter rather than the field, so every registered control gets
             ' the new Progress object.
             Me.UCBroadcaster.SetDynamicObjects(Value)

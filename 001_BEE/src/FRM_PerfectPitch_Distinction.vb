@@ -3,7 +3,7 @@ Public Class FRM_PerfectPitch_Distinction
     Private CHKs As New List(Of CheckBox)
 
     Private _Ready As Boolean
-    Private WithEvents LocalMIDImaster As CLS_MIDI_Master = MIDIMaster
+    Private WithEvents LocalMIDIMaster As CLS_MIDI_Master = MIDIMaster
 
     'Exercice lui-meme
     Public Progress As New Progress_PerfectPitch_Distinction
@@ -25,7 +25,7 @@ Public Class FRM_PerfectPitch_Distinction
         MIDIMaster.ShutUp()
         Progress.QuitExercise()
         ' A closed window stops listening to the MIDI keyboard.
-        LocalMIDImaster = Nothing
+        LocalMIDIMaster = Nothing
     End Sub
 
     '''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -52,7 +52,7 @@ Public Class FRM_PerfectPitch_Distinction
     End Sub
 
 #Region "USER INPUT"
-    Private Sub LocalMIDImaster_MIDIevt(ByVal Channel As Byte, ByVal Status As Byte, ByVal Data1 As Byte, ByVal Data2 As Byte, ByVal Data3 As Byte, ByVal BakedMIDI As CLS_MIDI_Master.tBakedMIDI) Handles LocalMIDImaster.MIDIevt
+    Private Sub LocalMIDIMaster_MIDIevt(ByVal Channel As Byte, ByVal Status As Byte, ByVal Data1 As Byte, ByVal Data2 As Byte, ByVal Data3 As Byte, ByVal BakedMIDI As CLS_MIDI_Master.tBakedMIDI) Handles LocalMIDIMaster.MIDIevt
         ' The pedal starts or replays the exercise whatever note number comes with it.
         If BakedMIDI.Pedal Then
             GO()
@@ -87,8 +87,8 @@ Public Class FRM_PerfectPitch_Distinction
         MIDIMaster.StopNote(NoteID)
         UserInputMIDI(NoteID, True)
     End Sub
-    Private Sub UserInputMIDI(ByVal MIDInote As Byte, ByVal UpDown As Boolean)
-        If Not UpDown Then
+    Private Sub UserInputMIDI(ByVal MIDInote As Byte, ByVal KeyUp As Boolean)
+        If Not KeyUp Then
             CTL_Piano_Helper_AI_Colors.Colorize(CtL_Piano, New Pattern({New Note(MIDInote)}))
             ' Without random notes, pressing a key picks the target note; releasing it keeps the
             ' choice.

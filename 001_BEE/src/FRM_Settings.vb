@@ -12,7 +12,7 @@ Public Class FRM_Settings
         Me.Close()
     End Sub
 
-    Private Sub FRM_Config_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FRM_Settings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         'Initialiser les valeurs à leur valeur de configuration
         'On commence par les listes déroulantes.
 

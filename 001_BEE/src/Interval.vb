@@ -37,7 +37,7 @@ Public Class IntervalGenerator
         Return Cnt
     End Function
     Public Function GenerateInterval() As Interval
-        Dim coord As New Random
+        Dim RND As New Random
         Dim ActiveInterval As New ArrayList
         For Each Interval As Interval In Me
             If Interval.Active Then
@@ -45,7 +45,7 @@ Public Class IntervalGenerator
             End If
         Next
         ' At least one interval must be active, as with the chords.
-        Return CType(ActiveInterval(coord.Next(0, ActiveInterval.Count)), Interval)
+        Return CType(ActiveInterval(RND.Next(0, ActiveInterval.Count)), Interval)
     End Function
     Public Sub New()
         For Each Value As eIntervals In System.Enum.GetValues(GetType(eIntervals))

@@ -26,17 +26,17 @@ Public Class Progress_PerfectPitch_Distinction
             CurPattern = New Pattern(NoteToGuess)
         End If
 
-        Dim FakePatt As New Pattern
+        Dim Excluded As New Pattern
 
         If ExpertMode = True Then
-            FakePatt.AddPattern(CurPattern)
+            Excluded.AddPattern(CurPattern)
         Else
             ' Disabling the target note keeps the random filler from containing it, so an "absent"
             ' question really lacks it.
             PatternGenerator.ActivateNote(CurPattern(0).NoteID, False)
         End If
 
-        PlayedPattern = PatternGenerator.Generate(Cnt, FakePatt)
+        PlayedPattern = PatternGenerator.Generate(Cnt, Excluded)
 
         If CurGuessQuality And ebmpGuess.NotePresente Then PlayedPattern.AddPattern(CurPattern)
 

@@ -1,7 +1,6 @@
 Public Class Progress_PerfectPitch_Interval
     Inherits Progress_BASE
 
-    Public PatternGenerator As New PatternGenerator(3, 6)
     Public IntervalGenerator As New IntervalGenerator()
 
     Enum ebmpGuess
@@ -14,6 +13,7 @@ Public Class Progress_PerfectPitch_Interval
     Public CurGuessQuality As ebmpGuess
 
     Public Sub New()
+        PatternGenerator = New PatternGenerator(3, 6)
         ' Stats_Master is shared, so creating this exercise wipes the history of every exercise.
         Stats_Master.Clear()
     End Sub

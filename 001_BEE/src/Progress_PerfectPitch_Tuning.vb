@@ -57,9 +57,9 @@ Public Class Progress_PerfectPitch_Tuning
         ' Every answer is marked good. Accuracy is kept as the answered tuning, to be compared
         ' with the question's tuning.
         CurGuessQuality = ebmpGuess.BonneRéponse
-        Dim NextChallenge As New PatternTuning(CurPattern(0), Answer)
+        Dim Response As New PatternTuning(CurPattern(0), Answer)
 
-        Stats_Master.Add(CurPattern, NextChallenge, CurGuessQuality, Chrono)
+        Stats_Master.Add(CurPattern, Response, CurGuessQuality, Chrono)
 
     End Sub
 

@@ -20,7 +20,7 @@ Public Class Progress_Theory_Interval
 
 
     Public Function GeneratePattern() As PatternInterval
-        Dim Patt = DirectCast(PatternGenerator.Generate(IntervalGenerator), PatternInterval)
+        Dim Patt As PatternInterval = PatternGenerator.Generate(IntervalGenerator)
         ' Both notes are moved to octave 5, whatever octave the generator chose.
         Patt.Tonique.Octave = 5
         Patt(1).Octave = 5
@@ -33,15 +33,15 @@ Public Class Progress_Theory_Interval
 
     Public Sub Digest(ByRef Pattern As Pattern)
         ChronoStop()
-        Dim Att As PatternInterval = CurPattern
-        Dim Response As Note
+        Dim Question As PatternInterval = CurPattern
+        Dim Expected As Note
         CurGuessQuality = ebmpGuessQuality.Bad
         ' Any answer with other than exactly one note stays Bad.
         If Pattern.Count = 1 Then
             ' The expected note is tonic plus offset, for example 60 + 7 = 67. Only NoteID is
             ' compared, so the octave is ignored.
-            Response = New Note(Att.Tonique.MIDI + Att.Interval.IntervalInSemiTons)
-            If Pattern(0).NoteID = Response.NoteID Then
+            Expected = New Note(Question.Tonique.MIDI + Question.Interval.IntervalInSemiTons)
+            If Pattern(0).NoteID = Expected.NoteID Then
                 CurGuessQuality = ebmpGuessQuality.Good
             End If
         End If
@@ -49,7 +49,6 @@ Public Class Progress_Theory_Interval
         Stats_Master.Add(CurPattern, Pattern, CurGuessQuality, Chrono)
         ' Only a good answer ends guessing; a bad one is recorded and the question stays open.
         _DoneGuessing = (CurGuessQuality And ebmpGuessQuality.Good) = ebmpGuessQuality.Good
-        Return
     End Sub
 
     Private ReadOnly Property HasIntervalGenerator_IntervalGenerator() As IntervalGenerator Implements Progress_BASE.IF_HasIntervalGenerator.IntervalGenerator

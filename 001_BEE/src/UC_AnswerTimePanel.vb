@@ -3,9 +3,9 @@ Public Class UC_AnswerTimePanel
     Implements IF_UserControl_UserFeedback
 
 #Region "IF_UserControl"
-    Public ReadOnly Property bmpUC_Type() As eBMPUC_Type Implements IF_UserControl.bmpUC_Type
+    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type Implements IF_UserControl.bmpUC_Type
         Get
-            Return eBMPUC_Type.UserFeedback
+            Return ebmpUC_Type.UserFeedback
         End Get
     End Property
 

@@ -192,9 +192,9 @@ Public Class UC_Tuner
         ApplyValueToTunerControl()
     End Sub
 
-    Public ReadOnly Property bmpUC_Type() As eBmpUC_Type Implements IF_UserControl.bmpUC_Type
+    Public ReadOnly Property bmpUC_Type() As ebmpUC_Type Implements IF_UserControl.bmpUC_Type
         Get
-            Return eBmpUC_Type.UserInput
+            Return ebmpUC_Type.UserInput
         End Get
     End Property
 

@@ -250,13 +250,11 @@ Public Class CLS_MIDI_Master
         _BendCent = BendCent
         Dim MSB, LSB As Byte
         Dim TotalBend As Integer
-        Dim x As Single
 
         ' BendCent is a fraction of the wheel range around the centre 8192: 0 gives 8192, -0.5
         ' gives 4096, and 0.5 gives 12288. The value goes out in two 7-bit data bytes, low first,
         ' so the wheel's top is 16383, which a bend of 1 gives.
-        x = BendCent * 8192 + 8192
-        TotalBend = Math.Min(CInt(x), 16383)
+        TotalBend = Math.Min(CInt(BendCent * 8192 + 8192), 16383)
         MSB = Int(TotalBend / 128)
         LSB = (TotalBend Mod 128)
         _MIDI_OutInst.SendMessage(MIDIWrapper.MIDIStatusMessages.PitchWheelChange, LSB, MSB, 0)
@@ -275,9 +273,8 @@ Public Class CLS_MIDI_Master
         TMR_AutoNotesOFF.Stop()
         If AutoNotesOFFDelayms <= 0 Then Exit Sub
 
-        TMR_AutoNotesOFF.AutoReset = True
         TMR_AutoNotesOFF.Interval = AutoNotesOFFDelayms
-        ' Only this last AutoReset assignment counts, so the timer fires once per play.
+        ' The timer fires once per play.
         TMR_AutoNotesOFF.AutoReset = False
         TMR_AutoNotesOFF.Start()
 

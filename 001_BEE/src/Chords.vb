@@ -16,7 +16,7 @@ Public Class Chord
     Public Sub New(ByVal Name As String, ByVal StringEcarts As String)
         Nom = Name
         ' Empty items, such as from a trailing comma, are skipped.
-        For Each Sp As String In StringEcarts.Split(CChar(","))
+        For Each Sp As String In StringEcarts.Split(","c)
             If Not String.IsNullOrEmpty(Sp) Then
                 Dim Value As Integer
                 Dim RightValue As Integer
@@ -33,19 +33,19 @@ Public Class Chord
                 ' Major-scale degree to offset, e.g. 5 gives 7; only degrees 1 to 7 are mapped.
                 Select Case Value
                     Case 1
-                        RightValue = CInt(0)
+                        RightValue = 0
                     Case 2
-                        RightValue = CInt(2)
+                        RightValue = 2
                     Case 3
-                        RightValue = CInt(4)
+                        RightValue = 4
                     Case 4
-                        RightValue = CInt(5)
+                        RightValue = 5
                     Case 5
-                        RightValue = CInt(7)
+                        RightValue = 7
                     Case 6
-                        RightValue = CInt(9)
+                        RightValue = 9
                     Case 7
-                        RightValue = CInt(11)
+                        RightValue = 11
                 End Select
                 ' b or B lowers by one and # raises by one, so "b3" gives 3 and "#5" gives 8.
                 If ModificateurString.ToLower = "b" Then

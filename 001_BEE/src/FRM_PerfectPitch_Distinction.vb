@@ -40,7 +40,7 @@ Public Class FRM_PerfectPitch_Distinction
         ' Only one answer counts per pattern; later clicks are ignored until GO builds a new one.
         If Progress.DoneGuessing Then Exit Sub
 
-        Dim Result As Progress_PerfectPitch_Distinction.ebmpGuess = Progress.Digest(Answer)
+        Progress.Digest(Answer)
 
         ' Once the answer is in, the button goes back to Go so the next press generates a new
         ' pattern instead of replaying.

@@ -162,7 +162,6 @@ Public Class FRM_PerfectPitch_Monophony
 #Region "Display"
     Public Sub RefreshDisplay()
         Dim tempstr As String
-        Dim octave As Byte
         Dim i As Progress_PerfectPitch_Monophony.ebmpGuess
 
         UC_Bravo.UpdateData()
@@ -215,8 +214,6 @@ Public Class FRM_PerfectPitch_Monophony
                 LST_Confusions.Items.Add(tempstr)
             Next
         End If
-
-        octave = 24
     End Sub
 
     Public Sub RefreshDisplayActiveNotes()

@@ -1,6 +1,6 @@
 Public Class FRM_Theorie
 
-    Dim Progress As New BEE.Progress_Theory_Interval
+    Dim Progress As New Progress_Theory_Interval
 
     Private Sub CMD_GO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_GO.Click
         Dim p As PatternInterval

@@ -17,7 +17,7 @@ Public Class Progress_PerfectPitch_Monophony
     Public IntegrationDieses As Boolean = False
 
     Public Function GeneratePattern() As Pattern
-        CurGuessQuality = 0
+        CurGuessQuality = ebmpGuess.Neant
         CurPattern = PatternGenerator.Generate(1)
         ChronoStart()
         _DoneGuessing = False
@@ -26,10 +26,10 @@ Public Class Progress_PerfectPitch_Monophony
     End Function
 
     Public Sub Digest(ByRef Pattern As Pattern)
-        ' 7 sets BonneRéponse, Note and Octave together. When FautesOctave is False, the right
-        ' note name in any octave counts as fully correct.
+        ' A right answer sets BonneRéponse, Note and Octave together. When FautesOctave is False,
+        ' the right note name in any octave counts as fully correct.
         If Pattern(0).MIDI = CurPattern(0).MIDI Or (Pattern(0).NoteID = CurPattern(0).NoteID And FautesOctave = False) Then
-            CurGuessQuality = 7
+            CurGuessQuality = ebmpGuess.BonneRéponse Or ebmpGuess.Note Or ebmpGuess.Octave
         ElseIf Pattern(0).NoteID = CurPattern(0).NoteID Then
             ' Right name in the wrong octave sets no BonneRéponse, so the question stays open.
             CurGuessQuality = ebmpGuess.Note

@@ -49,11 +49,11 @@ Public Class Stats_Master
 
     Public Shared Function CalcWinStripLen() As Integer
         Dim Cnt As Integer
-        ' Walks back from the newest entry and stops at the first one without bit 1. For example,
-        ' flags 1,0,1,3 give a streak of 2.
+        ' Walks back from the newest entry and stops at the first one without Guess_Result. For
+        ' example, flags 1,0,1,3 give a streak of 2.
         For n As Integer = Stats.Count - 1 To 0 Step -1
             Dim st As tStat = Stats(n)
-            If st.bmpGuessQuality And 1 Then
+            If st.bmpGuessQuality And ebmpGuessQuality.Guess_Result Then
                 Cnt += 1
             Else
                 Exit For
@@ -102,12 +102,12 @@ Public Class Stats_Master
 
     Public Shared Function ListGoodAnswers() As List(Of tStat)
         Return (From st As tStat In Stats _
-                Where (st.bmpGuessQuality And 1) = 1 _
+                Where (st.bmpGuessQuality And ebmpGuessQuality.Guess_Result) = ebmpGuessQuality.Guess_Result _
             ).ToList
     End Function
     Public Shared Function ListBadAnswers() As List(Of tStat)
         Return (From st As tStat In Stats _
-                Where (st.bmpGuessQuality And 1) = 0 _
+                Where (st.bmpGuessQuality And ebmpGuessQuality.Guess_Result) = 0 _
             ).ToList
     End Function
 

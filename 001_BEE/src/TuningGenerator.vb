@@ -1,9 +1,5 @@
 Public Class TuningGenerator
 
-    Public Sub New()
-
-    End Sub
-
     Public MinimumBend As Single = -1
     Public MaximumBend As Single = 1
 
@@ -12,6 +8,6 @@ Public Class TuningGenerator
 
         ' The upper bound of Next is exclusive, so +1 lets MaximumBend itself be drawn.
         Dim Whole As Integer = rnd.Next(MinimumBend * 1000, MaximumBend * 1000 + 1)
-        Return (Whole) / 1000
+        Return Whole / 1000
     End Function
 End Class

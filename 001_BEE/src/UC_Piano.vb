@@ -86,7 +86,7 @@ Public Partial Class UC_Piano
         If Pattern Is Nothing Then Return
 
         CtL_Piano.Color(Pattern.Tonique.MIDI) = cTonique
-        ' The second key is the tonic's MIDI number plus Interval.af; CByte throws
+        ' The second key is the tonic's MIDI number plus the interval; CByte throws
         ' OverflowException if that sum falls outside 0 to 255.
         CtL_Piano.Color(CByte(Pattern.Tonique.MIDI + Pattern.Interval.IntervalInSemiTons)) = cNote
     End Sub

@@ -145,8 +145,7 @@ Public Class UC_Tuner
 
     Private Sub HScrollBar_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar.Scroll
         ' The scroll bar takes e.NewValue only after this event.
-        Dim scrollvalue As Integer = e.NewValue
-        Me.Value = CSng(scrollvalue / 1000 * _Window.Width + _Window.Start)
+        Me.Value = CSng(e.NewValue / 1000 * _Window.Width + _Window.Start)
         RaiseEvent UserInput(IF_UserControl_UserInput.eInputType.Tuning, Me.Value)
     End Sub
 
@@ -188,7 +187,7 @@ Public Class UC_Tuner
     Private Sub CMD_SpeedTuning_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_Plus50.Click, CMD_Plus25.Click, CMD_Moins50.Click, CMD_Moins25.Click, CMD_Centre.Click
         ' Val reads the leading number of the caption, so "-25" gives -0.25; a caption with no
         ' leading number gives 0.
-        Me.Value = CSng((Val(sender.text) / 100))
+        Me.Value = CSng(Val(sender.text) / 100)
         ApplyValueToTunerControl()
     End Sub
 

@@ -9,7 +9,6 @@ Public Class FRM_PerfectPitch_Monophony
     ''' This WithEvents copy of the global MIDIMaster lets the form receive MIDIevt.
     ''' </summary>
     Private WithEvents LocalMIDIMaster As CLS_MIDI_Master = MIDIMaster
-    Private I As Integer
 #End Region
 
 #Region "Form Subz"
@@ -161,24 +160,24 @@ Public Class FRM_PerfectPitch_Monophony
 
 #Region "Display"
     Public Sub RefreshDisplay()
-        Dim tempstr As String
-        Dim i As Progress_PerfectPitch_Monophony.ebmpGuess
+        Dim Line As String
+        Dim Quality As Progress_PerfectPitch_Monophony.ebmpGuess
 
         UC_Bravo.UpdateData()
 
         If Stats_Master.Stats.Count = 0 Then
             UC_Bravo.UpdateMessage("", True)
         Else
-            i = Stats_Master.LastStat.bmpGuessQuality
-            If i And Progress_PerfectPitch_Monophony.ebmpGuess.BonneRéponse Then
+            Quality = Stats_Master.LastStat.bmpGuessQuality
+            If Quality And Progress_PerfectPitch_Monophony.ebmpGuess.BonneRéponse Then
                 UC_Bravo.UpdateMessage(Messages("[FR]BRAVO[EN]GOOD"), True)
             Else
                 ' Exactly the Note flag alone means the note name was right but the octave was
                 ' wrong.
-                If i = Progress_PerfectPitch_Monophony.ebmpGuess.Note Then
+                If Quality = Progress_PerfectPitch_Monophony.ebmpGuess.Note Then
                     UC_Bravo.UpdateMessage(Messages("[FR]Mauvais octave[EN]Wrong octave"), False)
                 Else
-                    If (i And Progress_PerfectPitch_Monophony.ebmpGuess.BonneRéponse) = 0 Then
+                    If (Quality And Progress_PerfectPitch_Monophony.ebmpGuess.BonneRéponse) = 0 Then
                         UC_Bravo.UpdateMessage("OOPS", False)
                     End If
                 End If
@@ -200,18 +199,18 @@ Public Class FRM_PerfectPitch_Monophony
 
             For Each cf As Confusion In Progress.ListByConfusion
                 If cf.Count = 1 Then
-                    tempstr = cf.Count.ToString & Messages("[FR] fois vous avez entendu un [EN] time you've heard a ")
+                    Line = cf.Count.ToString & Messages("[FR] fois vous avez entendu un [EN] time you've heard a ")
                 Else
-                    tempstr = cf.Count.ToString & Messages("[FR] fois vous avez entendu un [EN] times you've heard a ")
+                    Line = cf.Count.ToString & Messages("[FR] fois vous avez entendu un [EN] times you've heard a ")
                 End If
                 ' Equal names mean the same note name was given in another octave.
                 If cf.Truth = cf.ConfusedWith Then
-                    tempstr &= cf.Truth & Messages("[FR] et confondu l'octave[EN] and got the wrong octave")
+                    Line &= cf.Truth & Messages("[FR] et confondu l'octave[EN] and got the wrong octave")
                 Else
-                    tempstr &= cf.Truth & Messages("[FR] et répondu [EN] and answered ") & cf.ConfusedWith
+                    Line &= cf.Truth & Messages("[FR] et répondu [EN] and answered ") & cf.ConfusedWith
                 End If
 
-                LST_Confusions.Items.Add(tempstr)
+                LST_Confusions.Items.Add(Line)
             Next
         End If
     End Sub

@@ -1,5 +1,5 @@
 Public Class CTL_ProgressBar
-    Private zValue As Byte = 33
+    Private _Value As Byte = 33
 
     Private Sub CTL_ProgressBar_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' Copies the full size to get the width, then Redraw resets the height to the current
@@ -19,15 +19,15 @@ Public Class CTL_ProgressBar
 
     Public Property Value() As Byte
         Get
-            Return zValue
+            Return _Value
         End Get
         Set(ByVal value As Byte)
             If value < 0 Then
-                zValue = 0
+                _Value = 0
             ElseIf value > 100 Then
-                zValue = 100
+                _Value = 100
             Else
-                zValue = value
+                _Value = value
             End If
             Redraw()
         End Set
@@ -35,7 +35,6 @@ Public Class CTL_ProgressBar
 
     Private Sub Redraw()
         ' Bar height scales with control height, e.g. 415 pixels at 33 gives CInt(136.95) = 137.
-        Dim Value As Integer = CInt(Me.Height * (zValue / 100.0))
-        Me.CTL_Progress.Height = Value
+        Me.CTL_Progress.Height = CInt(Me.Height * (_Value / 100.0))
     End Sub
 End Class

@@ -20,28 +20,25 @@ Public Class CTL_VuMeter
         Public Value As Integer
         Public Color As Color
 
-        Sub New()
-
-        End Sub
         Public Sub Draw(ByRef Graphics As Graphics, ByRef Boundaries As Rectangle)
             Dim AiguillePinceau As New Pen(Color, 1)
             Dim AiguilleFigure As New GraphicsPath
 
-            Dim AiguillePivit As Point
+            Dim AiguillePivot As Point
             Dim AiguilleSommet As Point
 
-            AiguillePivit = New Point(CInt(Boundaries.Width / 2), CInt(Boundaries.Height))
+            AiguillePivot = New Point(CInt(Boundaries.Width / 2), CInt(Boundaries.Height))
             ' The needle starts flat, from the left edge to the bottom-centre pivot, so angle 0
             ' points left and 180 points right.
             AiguilleSommet = New Point(0, CInt(Boundaries.Height))
 
-            AiguilleFigure.AddLine(AiguilleSommet, AiguillePivit)
+            AiguilleFigure.AddLine(AiguilleSommet, AiguillePivot)
 
             Dim Matrice As New Matrix
 
             ' Rotating about the pivot keeps the needle's base fixed at the centre of the dial's
             ' baseline.
-            Matrice.RotateAt(GetNeedleAngle, AiguillePivit)
+            Matrice.RotateAt(GetNeedleAngle, AiguillePivot)
             AiguilleFigure.Transform(Matrice)
 
             Graphics.DrawPath(AiguillePinceau, AiguilleFigure)
@@ -155,8 +152,6 @@ Public Class CTL_VuMeter
     Private Sub CTL_VuMeter_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim CadranPinceau As New Pen(_CadranColor, 1)
         Dim CadranFigure As New GraphicsPath
-        Dim Middle As New Point(CInt(CadranPinceau.Width), CInt(CadranPinceau.Width))
-        Dim Range As New Point(CInt(Me.Width - (CadranPinceau.Width * 2)), CInt(Me.Height - (CadranPinceau.Width * 2)))
         Dim CadranBoundaries As New Rectangle
         Dim RotationCercle As New Rectangle
 

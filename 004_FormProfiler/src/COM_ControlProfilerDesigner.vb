@@ -1,7 +1,4 @@
 Option Strict On
-Imports System.ComponentModel.Design
-Imports System.Windows.Forms
-Imports System.ComponentModel
 
 ''' <summary>
 ''' Designer for the profiler. Double-clicking the component applies its profile to the form, and

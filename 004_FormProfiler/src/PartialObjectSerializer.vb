@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports System.ComponentModel
-Imports System.Drawing
 Imports System.Xml
 Imports System.Reflection
 Imports System.Text
@@ -110,15 +107,13 @@ Public Class PartialObjectSerializer
     End Sub
 
     Public Shared Function SaveState(ByVal Name As String, ByVal ThisObject As Object, ByVal ThisSignature As Type) As String
-        Dim Members() As String = EnumProps(ThisSignature)
-        Return SaveState(Name, ThisObject, Members)
+        Return SaveState(Name, ThisObject, EnumProps(ThisSignature))
     End Function
 
     Public Shared Function SaveState(ByVal Name As String, ByVal ThisObject As Object, ByVal Members As String) As String
         ' Members is a semicolon-separated list of names, e.g. "Left;Top;Width" becomes three
         ' attributes.
-        Dim Members2() As String = Members.Split(";"c)
-        Return SaveState(Name, ThisObject, Members2)
+        Return SaveState(Name, ThisObject, Members.Split(";"c))
     End Function
 
     Public Shared Function SaveState(ByVal Name As String, ByVal ThisObject As Object, ByVal Members() As String) As String
@@ -173,11 +168,11 @@ Public Class PartialObjectSerializer
         ' are not listed.
         Dim Members() As MemberInfo = T.GetProperties.Where(Function(P) P.GetIndexParameters.Length = 0).ToArray
         Dim I As Integer
-        Dim FielList(Members.Length - 1) As String
+        Dim Names(Members.Length - 1) As String
         For I = 0 To Members.Length - 1
-            FielList(I) = Members(I).Name
+            Names(I) = Members(I).Name
         Next
-        Return FielList
+        Return Names
     End Function
 
     Private Shared Function GetPropValue(ByRef Obj As Object, ByVal PropName As String) As Object

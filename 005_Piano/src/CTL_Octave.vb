@@ -163,20 +163,16 @@ Public Class CTL_Octave
     'Show the frequency of each note on its key:
     Public Sub ShowFreq(ByVal Octave As Byte)
         For i = 0 To 11
-            'These variables must be passed in to this function in order to show the correct values:
-            Dim OctaveFreq As Byte = Octave
-
             ' The integer part is padded to three digits and the decimals go on a second line, so
             ' 138.59 shows as "138" over ".59".
-            CTLArr(i).Text = Format(CalcFreq(OctaveFreq, i), "000" & vbCrLf & ".00")        'Add a linefeed to create the desired formatting.
+            CTLArr(i).Text = Format(CalcFreq(Octave, i), "000" & vbCrLf & ".00")        'Add a linefeed to create the desired formatting.
         Next
     End Sub
 
     Private Function CalcFreq(ByVal Octave As Byte, ByVal Note As Byte) As Single
         ' Note 9 (LA) gives exactly 110 * 2^Octave, doubling with each octave, and each semitone up or
         ' down multiplies by 2^(1/12). For Octave 1, Note 0: 220 * 2^(-9/12) = 130.81.
-        CalcFreq = Math.Round(110 * 2 ^ Octave * 2 ^ ((Note - 9) / 12), 2)        'Rounded to 2 decimal places
-        Return CalcFreq
+        Return Math.Round(110 * 2 ^ Octave * 2 ^ ((Note - 9) / 12), 2)        'Rounded to 2 decimal places
     End Function
 
 End Class

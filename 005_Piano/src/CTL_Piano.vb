@@ -34,11 +34,10 @@ Public Class CTL_Piano
             Dim i As Integer
             'Si nombre d'octaves < à l'existant
             If _OctaveCount > Value Then
-                Dim I2 As Byte = 0
-                I2 = _OctaveCount - Value
+                Dim Surplus As Byte = _OctaveCount - Value
                 ' Only the surplus octaves at the end are unhooked and removed. ReDim Preserve
                 ' below then shortens the array.
-                For i = CTLArr.Length - 1 To (CTLArr.Length - I2) Step -1
+                For i = CTLArr.Length - 1 To (CTLArr.Length - Surplus) Step -1
                     RemoveHandler CTLArr(i).NoteUp, AddressOf Note_Up
                     RemoveHandler CTLArr(i).NoteDown, AddressOf Note_Down
                     Me.Controls.Remove(CTLArr(i))
